@@ -1,0 +1,245 @@
+' Stand-in for RichTextBoxExtended, an outside control: a RichTextBox under a toolbar whose
+' buttons open, save and format the text.
+Namespace RichTextBoxExtended
+
+    Public Enum StampActions
+        EditedBy
+        EnglishDate
+    End Enum
+
+    Public Class RichTextBoxExtended
+        Inherits UserControl
+
+        Private ReadOnly m_colButtons As New Dictionary(Of String, ToolStripButton)
+
+        Public Sub New()
+            RichTextBox = New RichTextBox()
+            RichTextBox.Dock = DockStyle.Fill
+            Toolbar = New ToolStrip()
+            Toolbar.Dock = DockStyle.Top
+            Toolbar.GripStyle = ToolStripGripStyle.Hidden
+            Controls.Add(RichTextBox)
+            Controls.Add(Toolbar)
+            AddButton("Open", "打开", AddressOf OpenFile)
+            AddButton("Save", "保存", AddressOf SaveFile)
+            AddButton("Cut", "剪切", Sub() RichTextBox.Cut())
+            AddButton("Copy", "复制", Sub() RichTextBox.Copy())
+            AddButton("Paste", "粘贴", Sub() RichTextBox.Paste())
+            AddButton("Undo", "撤销", Sub() RichTextBox.Undo())
+            AddButton("Redo", "重做", Sub() RichTextBox.Redo())
+            AddButton("Bold", "粗体", Sub() ToggleStyle(FontStyle.Bold))
+            AddButton("Italic", "斜体", Sub() ToggleStyle(FontStyle.Italic))
+            AddButton("Underline", "下划线", Sub() ToggleStyle(FontStyle.Underline))
+            AddButton("Strikeout", "删除线", Sub() ToggleStyle(FontStyle.Strikeout))
+            AddButton("LeftJustify", "左对齐", Sub() RichTextBox.SelectionAlignment = HorizontalAlignment.Left)
+            AddButton("CenterJustify", "居中", Sub() RichTextBox.SelectionAlignment = HorizontalAlignment.Center)
+            AddButton("RightJustify", "右对齐", Sub() RichTextBox.SelectionAlignment = HorizontalAlignment.Right)
+            AddButton("Bullet", "项目符号", Sub() RichTextBox.SelectionBullet = Not RichTextBox.SelectionBullet)
+            AddButton("Colors", "颜色", AddressOf PickColor)
+            AddButton("Font", "字体", AddressOf PickFont)
+            AddButton("Stamp", "图章", AddressOf InsertStamp)
+            ' A key pressed in the text is this control's own KeyDown too.
+            AddHandler RichTextBox.KeyDown, Sub(sender As Object, e As KeyEventArgs) OnKeyDown(e)
+        End Sub
+
+        Public ReadOnly Property RichTextBox() As RichTextBox
+        Public ReadOnly Property Toolbar() As ToolStrip
+        Public Property StampAction() As StampActions
+        Public Property StampColor() As Color = Color.Blue
+
+        Private Sub AddButton(ByVal sName As String, ByVal sText As String, ByVal oAction As Action)
+            Dim btn As New ToolStripButton(sText)
+            btn.Name = "btn" & sName
+            AddHandler btn.Click, Sub() oAction()
+            m_colButtons(sName) = btn
+            Toolbar.Items.Add(btn)
+        End Sub
+
+        Private Sub ShowButton(ByVal sName As String, ByVal bShow As Boolean)
+            m_colButtons(sName).Visible = bShow
+        End Sub
+
+        Private Sub ToggleStyle(ByVal eStyle As FontStyle)
+            Dim oFont As Font = RichTextBox.SelectionFont
+            If oFont Is Nothing Then oFont = RichTextBox.Font
+            RichTextBox.SelectionFont = New Font(oFont, oFont.Style Xor eStyle)
+        End Sub
+
+        Private Sub OpenFile()
+            Using dlg As New OpenFileDialog()
+                dlg.Filter = "RTF (*.rtf)|*.rtf|*.*|*.*"
+                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.LoadFile(dlg.FileName)
+            End Using
+        End Sub
+
+        Private Sub SaveFile()
+            Using dlg As New SaveFileDialog()
+                dlg.Filter = "RTF (*.rtf)|*.rtf"
+                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.SaveFile(dlg.FileName)
+            End Using
+        End Sub
+
+        Private Sub PickColor()
+            Using dlg As New ColorDialog()
+                dlg.Color = RichTextBox.SelectionColor
+                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.SelectionColor = dlg.Color
+            End Using
+        End Sub
+
+        Private Sub PickFont()
+            Using dlg As New FontDialog()
+                dlg.Font = RichTextBox.SelectionFont
+                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.SelectionFont = dlg.Font
+            End Using
+        End Sub
+
+        ''' <summary>Inserts what StampAction names at the caret, in StampColor.</summary>
+        Private Sub InsertStamp()
+            Dim dtNow As Date = Date.Now
+            Dim sStamp As String
+            If StampAction = StampActions.EditedBy Then
+                sStamp = "Edited by " & Environment.UserName & " on " & dtNow.ToString(Globalization.CultureInfo.GetCultureInfo("en-US"))
+            Else
+                sStamp = dtNow.ToString("D", Globalization.CultureInfo.GetCultureInfo("en-US"))
+            End If
+            RichTextBox.SelectionColor = StampColor
+            RichTextBox.SelectedText = sStamp
+        End Sub
+
+        Public Property DetectURLs() As Boolean
+            Get
+                Return RichTextBox.DetectUrls
+            End Get
+            Set(ByVal value As Boolean)
+                RichTextBox.DetectUrls = value
+            End Set
+        End Property
+
+        Public Property AcceptsTab() As Boolean
+            Get
+                Return RichTextBox.AcceptsTab
+            End Get
+            Set(ByVal value As Boolean)
+                RichTextBox.AcceptsTab = value
+            End Set
+        End Property
+
+        Public Property AutoWordSelection() As Boolean
+            Get
+                Return RichTextBox.AutoWordSelection
+            End Get
+            Set(ByVal value As Boolean)
+                RichTextBox.AutoWordSelection = value
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowOpen() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Open", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowSave() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Save", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowCut() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Cut", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowCopy() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Copy", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowPaste() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Paste", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowUndo() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Undo", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowRedo() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Redo", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowBold() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Bold", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowItalic() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Italic", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowUnderline() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Underline", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowStrikeout() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Strikeout", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowLeftJustify() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("LeftJustify", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowCenterJustify() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("CenterJustify", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowRightJustify() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("RightJustify", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowBullet() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Bullet", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowColors() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Colors", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowFont() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Font", value)
+            End Set
+        End Property
+
+        Public WriteOnly Property ShowStamp() As Boolean
+            Set(ByVal value As Boolean)
+                ShowButton("Stamp", value)
+            End Set
+        End Property
+    End Class
+
+End Namespace
