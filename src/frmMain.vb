@@ -121,7 +121,7 @@ Partial Public Class frmMain
         If g_bState_NodeAdd = False Then
             ShowRecord(oTv.SelectedNode.Tag)
         End If
-        ToolBar1.Items(1).Enabled = True
+        ToolBar1.Items(3).Enabled = True
     End Sub
     Public Sub ShowRecord(ByVal iUID As String)
         Try
@@ -207,8 +207,9 @@ Partial Public Class frmMain
 
                 newNode.Remove()
 
-                ' A parent left with no children is switched to the leaf icons.
-                If s.GetNodeCount(True) = 0 Then
+                ' A parent left with no children is switched to the leaf icons; a dragged root node
+                ' has no parent.
+                If Not s Is Nothing AndAlso s.GetNodeCount(True) = 0 Then
                     With s
                         .ImageIndex = g_myAppConsts.ImageIndexLeaf
                         .SelectedImageIndex = g_myAppConsts.SelectedImageIndexLeaf
@@ -253,8 +254,8 @@ Partial Public Class frmMain
                             ByVal bNodeSelected As Boolean, _
                             ByVal bNodesDirty As Boolean)
 
-        ' Toolbar items are addressed by position in the designer's AddRange list: 1 is
-        ' btnExpandAll, 2 is btnCollAll and 6 is btnHelp. Reordering that list changes which
+        ' Toolbar items are addressed by position in the designer's AddRange list: 2 is
+        ' btnCollAll, 3 is btnSave and 6 is btnHelp. Reordering that list changes which
         ' button these lines toggle.
         ToolBar1.Items(6).Enabled = True
         ToolBar1.Items(2).Enabled = True
@@ -273,9 +274,9 @@ Partial Public Class frmMain
             End If
 
             If bNodesDirty Then
-                ToolBar1.Items(1).Enabled = True
+                ToolBar1.Items(3).Enabled = True
             Else
-                ToolBar1.Items(1).Enabled = False
+                ToolBar1.Items(3).Enabled = False
             End If
         Else
             ' With an empty tree only adding stays possible.
@@ -285,9 +286,9 @@ Partial Public Class frmMain
             MenuEx.Enabled = False
             MenuRename.Enabled = False
             If bNodesDirty Then
-                ToolBar1.Items(1).Enabled = True
+                ToolBar1.Items(3).Enabled = True
             Else
-                ToolBar1.Items(1).Enabled = False
+                ToolBar1.Items(3).Enabled = False
             End If
         End If
 
@@ -295,7 +296,7 @@ Partial Public Class frmMain
     Private Sub btnFile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim newFile As OpenFileDialog = New OpenFileDialog()
         If newFile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ToolBar1.Items(1).Enabled = True
+            ToolBar1.Items(3).Enabled = True
         End If
 
     End Sub
