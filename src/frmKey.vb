@@ -1,8 +1,9 @@
 Public Class frmKey
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' Hide, not Close, keeps the form alive for reuse.
-        Me.Hide()
+        ' The form is shown modally, so Close only hides it and keeps it alive for the caller to
+        ' read; under Mono, Hide would leave the main window disabled.
+        Me.Close()
     End Sub
 
     ''' <summary>

@@ -17,7 +17,11 @@ Public Class StartTests
                             modMain.Main()
                         End Sub)
         Finally
-            SaveSetting(g_myAppConsts.AppName, "Database", "Location", sOld)
+            If sOld = "" Then
+                DeleteSetting(g_myAppConsts.AppName, "Database", "Location")
+            Else
+                SaveSetting(g_myAppConsts.AppName, "Database", "Location", sOld)
+            End If
         End Try
         Assert.Equal("C# 程序设计3|VB.NET 窗体编程2", sRoots)
         Assert.Equal("C# 程序设计入门|C# 程序设计", sLesson)
