@@ -63,13 +63,17 @@ Public Class CTreeView
     ''' Takes tn and its subtree out of the tree; their rows are deleted when the outline is saved.
     ''' </summary>
     Public Sub DeleteNode(ByVal tn As TreeNode)
+        MarkDeleted(tn)
+        tn.Remove()
+    End Sub
+
+    Private Sub MarkDeleted(ByVal tn As TreeNode)
         If Not tn.Tag Is Nothing Then
             m_colDeleted.Add(tn.Tag)
         End If
         For Each tnChild As TreeNode In tn.Nodes
-            DeleteNode(tnChild)
+            MarkDeleted(tnChild)
         Next
-        tn.Remove()
     End Sub
 
     ''' <summary>

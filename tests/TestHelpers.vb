@@ -64,6 +64,33 @@ Module TestHelpers
         Return Function() sMessage
     End Function
 
+    ''' <summary>Answers the next frmDemo with its OK button and gives back its message.</summary>
+    Function AnswerDemo() As Func(Of String)
+        Dim sMessage As String = Nothing
+        WhenShown(Function(f) TypeOf f Is frmDemo, Sub(f)
+                                                        sMessage = CType(f, frmDemo).labMessage.Text
+                                                        ClickButton(f, "确定")
+                                                    End Sub)
+        Return Function() sMessage
+    End Function
+
+    ''' <summary>Types sText into the next InputBox and answers OK.</summary>
+    Sub AnswerInput(ByVal sText As String)
+        WhenShown(Function(f) f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox).Any(), _
+                  Sub(f)
+                      f.Controls.OfType(Of TextBox).First().Text = sText
+                      ClickButton(f, "OK")
+                  End Sub)
+    End Sub
+
+    ''' <summary>Drags tnSource onto tnTarget (Nothing: onto empty space) through frmMain's drag handlers.</summary>
+    Sub Drop(ByVal f As frmMain, ByVal tnSource As TreeNode, ByVal tnTarget As TreeNode)
+        GetType(frmMain).GetField("m_tnSource", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, tnSource)
+        Dim ptTarget As Drawing.Point = f.oTv.PointToScreen(If(tnTarget Is Nothing, New Drawing.Point(5, f.oTv.Height - 5), _
+                                                                 New Drawing.Point(tnTarget.Bounds.X + 5, tnTarget.Bounds.Y + 5)))
+        f.oTv_DragDrop(f.oTv, New DragEventArgs(New DataObject(tnSource), 0, ptTarget.X, ptTarget.Y, DragDropEffects.Move, DragDropEffects.Move))
+    End Sub
+
     Sub ClickButton(ByVal oParent As Control, ByVal sText As String)
         For Each c As Control In oParent.Controls.Cast(Of Control)().ToArray()
             If TypeOf c Is Button AndAlso c.Text = sText Then
