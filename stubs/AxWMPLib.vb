@@ -1,6 +1,5 @@
 ' Stand-in for AxWMPLib.AxWindowsMediaPlayer, the ActiveX wrapper of Windows Media Player: a
 ' device with no COM here. It plays nothing; it shows the URL it was given and keeps its settings.
-Imports System.ComponentModel
 
 Namespace AxWMPLib
 

@@ -1,7 +1,5 @@
 ' Stand-in for FarsiLibrary.Win's FATabStrip and FATabStripItem, an outside tab control: a strip
 ' of headers, one per item, over the page of the selected item.
-Imports System.ComponentModel
-Imports System.Collections.ObjectModel
 
 Namespace FarsiLibrary.Win
 

@@ -1,7 +1,6 @@
 ' Stand-in for the OLE DB provider (System.Data.OleDb with the Jet engine behind an Access .mdb),
 ' which Mono does not implement. It keeps the provider's names and does the work through SQLite
 ' (Mono.Data.Sqlite): the "Data Source" of the OLE DB connection string names the database file.
-Imports Mono.Data.Sqlite
 
 Namespace OleDb
 

@@ -1,6 +1,5 @@
 ' Stand-in for WizardBase, an outside wizard control: one step shows at a time over a row of
 ' Help, Back, Next/Finish and Cancel buttons.
-Imports System.Collections.ObjectModel
 
 Namespace WizardBase
 

@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>
 ''' Starts the program on a fresh course database and answers its dialogs. The tests run on one
 ''' UI thread, one after another.
