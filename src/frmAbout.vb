@@ -7,8 +7,4 @@ Public Class frmAbout
         labName.Text = g_myAppConsts.MsgCaption
         labVersion.Text = "版本 " & My.Application.Info.Version.ToString
     End Sub
-
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Me.Close()
-    End Sub
 End Class

@@ -10,6 +10,5 @@ Public Class frmLogin
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         g_sDbLocation = Trim(txtLocation.Text)
-        Me.Close()
     End Sub
 End Class
