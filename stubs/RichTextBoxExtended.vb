@@ -7,13 +7,54 @@ Namespace RichTextBoxExtended
         EnglishDate
     End Enum
 
+    ''' <summary>
+    ''' Mono's RichTextBox writes a character past ASCII in its Rtf as \' and the character's hex
+    ''' code (\'5B66), which RTF reads as a one-byte escape, and drops such a character that stands
+    ''' as it is in an RTF string it is given. This Rtf passes every such character as \uN? both ways.
+    ''' </summary>
+    Public Class UnicodeRichTextBox
+        Inherits RichTextBox
+
+        Public Shadows Property Rtf() As String
+            Get
+                Dim sRtf As String = MyBase.Rtf
+                Dim colWide As New Queue(Of Char)(Text.Where(Function(c) AscW(c) > 127))
+                Dim sb As New StringBuilder()
+                Dim i As Integer = 0
+                Do While i < sRtf.Length
+                    Dim sHex As String = If(colWide.Count = 0, Nothing, "\'" & Hex(AscW(colWide.Peek())))
+                    If sHex IsNot Nothing AndAlso String.CompareOrdinal(sRtf, i, sHex, 0, sHex.Length) = 0 Then
+                        sb.Append(colWide.Dequeue())
+                        i += sHex.Length
+                    Else
+                        sb.Append(sRtf(i))
+                        i += 1
+                    End If
+                Loop
+                Return Escape(sb.ToString())
+            End Get
+            Set(ByVal value As String)
+                MyBase.Rtf = Escape(value)
+            End Set
+        End Property
+
+        Private Shared Function Escape(ByVal sRtf As String) As String
+            Dim sb As New StringBuilder()
+            For Each c As Char In sRtf
+                Dim iCode As Integer = AscW(c)
+                sb.Append(If(iCode > 127, "\u" & If(iCode > 32767, iCode - 65536, iCode) & "?", c))
+            Next
+            Return sb.ToString()
+        End Function
+    End Class
+
     Public Class RichTextBoxExtended
         Inherits UserControl
 
         Private ReadOnly m_colButtons As New Dictionary(Of String, ToolStripButton)
 
         Public Sub New()
-            RichTextBox = New RichTextBox()
+            RichTextBox = New UnicodeRichTextBox()
             RichTextBox.Dock = DockStyle.Fill
             Toolbar = New ToolStrip()
             Toolbar.Dock = DockStyle.Top
@@ -42,7 +83,7 @@ Namespace RichTextBoxExtended
             AddHandler RichTextBox.KeyDown, Sub(sender As Object, e As KeyEventArgs) OnKeyDown(e)
         End Sub
 
-        Public ReadOnly Property RichTextBox() As RichTextBox
+        Public ReadOnly Property RichTextBox() As UnicodeRichTextBox
         Public ReadOnly Property Toolbar() As ToolStrip
         Public Property StampAction() As StampActions
         Public Property StampColor() As Color = Color.Blue
@@ -68,14 +109,14 @@ Namespace RichTextBoxExtended
         Private Sub OpenFile()
             Using dlg As New OpenFileDialog()
                 dlg.Filter = "RTF (*.rtf)|*.rtf|*.*|*.*"
-                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.LoadFile(dlg.FileName)
+                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.Rtf = File.ReadAllText(dlg.FileName)
             End Using
         End Sub
 
         Private Sub SaveFile()
             Using dlg As New SaveFileDialog()
                 dlg.Filter = "RTF (*.rtf)|*.rtf"
-                If dlg.ShowDialog() = DialogResult.OK Then RichTextBox.SaveFile(dlg.FileName)
+                If dlg.ShowDialog() = DialogResult.OK Then File.WriteAllText(dlg.FileName, RichTextBox.Rtf)
             End Using
         End Sub
 

@@ -4,6 +4,12 @@ Public Class LessonTests
     <Fact>
     Public Sub SelectingALessonShowsIt()
         Dim f As frmMain = StartMain()
+        Using oConn As New SqliteConnection("Data Source=" & g_sDbLocation & ";Version=3")
+            oConn.Open()
+            Using oCmd As New SqliteCommand("UPDATE CourseX SET sName = NULL WHERE uid = 4", oConn)
+                oCmd.ExecuteNonQuery()
+            End Using
+        End Using
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 4)
         Assert.Equal("第三课 循环语句", f.labTaskName.Text)
         Assert.Equal(" ", f.GroupBox2.Text)
@@ -13,9 +19,7 @@ Public Class LessonTests
         Assert.False(f.AxWindowsMediaPlayer1.Visible Or f.AxWindowsMediaPlayer2.Visible)
 
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 3)
-        Dim oPlaceholder As New RichTextBox()
-        oPlaceholder.Rtf = "{\rtf1\ansicpg936 此处 \b 无内容\b0.}"
-        Assert.Equal(oPlaceholder.Text, f.rtfTask.RichTextBox.Text)
+        Assert.Equal("此处 无内容.", f.rtfTask.RichTextBox.Text)
         Assert.Equal("条件语句", f.GroupBox2.Text)
         Assert.True(f.AxWindowsMediaPlayer1.Visible)
         Assert.Equal("video/if.avi", f.AxWindowsMediaPlayer1.URL)
@@ -27,7 +31,7 @@ Public Class LessonTests
     Public Sub SavingTheNotesWritesTheRecord()
         Dim f As frmMain = StartMain()
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
-        f.rtfTask.RichTextBox.Text = "Declare an integer."
+        f.rtfTask.RichTextBox.Text = "学习任务：声明一个整型变量。"
         f.txtMedia_B.Text = "video/int.avi"
         Dim sMessage As Func(Of String) = AnswerDemo()
         Click(f, "btnSave")
@@ -36,7 +40,7 @@ Public Class LessonTests
         Click(f, "btnReload")
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 3)
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
-        Assert.Equal("Declare an integer.", f.rtfTask.RichTextBox.Text.Trim())
+        Assert.Equal("学习任务：声明一个整型变量。", f.rtfTask.RichTextBox.Text.Trim())
         Assert.True(f.AxWindowsMediaPlayer2.Visible)
         Assert.Equal("video/int.avi", f.AxWindowsMediaPlayer2.URL)
         f.Dispose()
