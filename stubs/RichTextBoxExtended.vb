@@ -11,6 +11,9 @@ Namespace RichTextBoxExtended
     ''' Mono's RichTextBox writes a character past ASCII in its Rtf as \' and the character's hex
     ''' code (\'5B66), which RTF reads as a one-byte escape, and drops such a character that stands
     ''' as it is in an RTF string it is given. This Rtf passes every such character as \uN? both ways.
+    ''' In text that holds a backslash or a brace, Mono also doubles the backslash of some of those
+    ''' escapes (\\'8F93) and leaves some braces bare; the getter reads the first as the character
+    ''' and escapes the second, since the body Mono writes holds no groups.
     ''' </summary>
     Public Class UnicodeRichTextBox
         Inherits RichTextBox
@@ -19,16 +22,22 @@ Namespace RichTextBoxExtended
             Get
                 Dim sRtf As String = MyBase.Rtf
                 Dim colWide As New Queue(Of Char)(Text.Where(Function(c) AscW(c) > 127))
+                Dim iBody As Integer = sRtf.IndexOf("\pard")
+                Dim iEnd As Integer = sRtf.LastIndexOf("}"c)
                 Dim sb As New StringBuilder()
                 Dim i As Integer = 0
                 Do While i < sRtf.Length
                     Dim sHex As String = If(colWide.Count = 0, Nothing, "\'" & Hex(AscW(colWide.Peek())))
-                    If sHex IsNot Nothing AndAlso String.CompareOrdinal(sRtf, i, sHex, 0, sHex.Length) = 0 Then
+                    Dim iDouble As Integer = If(String.CompareOrdinal(sRtf, i, "\\", 0, 2) = 0, 1, 0)
+                    If sHex IsNot Nothing AndAlso String.CompareOrdinal(sRtf, i + iDouble, sHex, 0, sHex.Length) = 0 Then
                         sb.Append(colWide.Dequeue())
-                        i += sHex.Length
+                        i += iDouble + sHex.Length
                     Else
-                        sb.Append(sRtf(i))
-                        i += 1
+                        ' A backslash takes the next character with it; a brace left on its own in the body is text.
+                        Dim iTake As Integer = Math.Min(If(sRtf(i) = "\"c, 2, 1), sRtf.Length - i)
+                        If (sRtf(i) = "{"c OrElse sRtf(i) = "}"c) AndAlso i > iBody AndAlso i < iEnd Then sb.Append("\"c)
+                        sb.Append(sRtf, i, iTake)
+                        i += iTake
                     End If
                 Loop
                 Return Escape(sb.ToString())

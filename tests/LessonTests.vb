@@ -31,7 +31,7 @@ Public Class LessonTests
     Public Sub SavingTheNotesWritesTheRecord()
         Dim f As frmMain = StartMain()
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
-        f.rtfTask.RichTextBox.Text = "学习任务：声明一个整型变量。"
+        f.rtfTask.RichTextBox.Text = "学习任务：if (a) { 输出 }"
         f.txtMedia_B.Text = "video/int.avi"
         Dim sMessage As Func(Of String) = AnswerDemo()
         Click(f, "btnSave")
@@ -40,7 +40,7 @@ Public Class LessonTests
         Click(f, "btnReload")
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 3)
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
-        Assert.Equal("学习任务：声明一个整型变量。", f.rtfTask.RichTextBox.Text.Trim())
+        Assert.Equal("学习任务：if (a) { 输出 }", f.rtfTask.RichTextBox.Text.Trim())
         Assert.True(f.AxWindowsMediaPlayer2.Visible)
         Assert.Equal("video/int.avi", f.AxWindowsMediaPlayer2.URL)
         f.Dispose()
