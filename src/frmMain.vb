@@ -23,8 +23,8 @@ Partial Public Class frmMain
     Private m_tnSource As TreeNode
 
     ''' <summary>
-    ''' sk holds the extra technical notes as RTF, loaded from demo.rtf, edited in frmKey and saved
-    ''' as mRecordContent.
+    ''' sk holds the extra technical notes as RTF, loaded from mRecordContent (demo.rtf where it is
+    ''' NULL), edited in frmKey and saved as mRecordContent.
     ''' </summary>
     Private sk As String = ""
     ''' <summary>
@@ -124,6 +124,7 @@ Partial Public Class frmMain
         ToolBar1.Items(3).Enabled = True
     End Sub
     Public Sub ShowRecord(ByVal iUID As String)
+        Dim oDr As OleDb.OleDbDataReader = Nothing
         Try
             ' Showing a record is refused while a node add is pending; saving the outline clears
             ' that state.
@@ -133,7 +134,6 @@ Partial Public Class frmMain
                 Exit Sub
             End If
             Dim tmp As String = ""
-            Dim oDr As OleDb.OleDbDataReader
             ' Val makes the id numeric before it is put into the SQL, e.g. "12abc" gives 12 and ""
             ' or Nothing gives 0.
             oDr = CDataSvcs.GetReader("SELECT * FROM [CourseX] WHERE uid = " & CLng(Val(iUID)) & ";")
@@ -150,12 +150,21 @@ Partial Public Class frmMain
                 rtfTask.RichTextBox.Rtf = IIf(oDr.Item("mTaskResult") Is System.DBNull.Value, _
                                                "{\rtf1\ansicpg936 此处 \b 无内容\b0.}", oDr.Item("mTaskResult"))
 
-                ' These two panes and sk always come from data\demo.rtf under the current
-                ' directory, not from the record. Starting the program from another folder makes
-                ' the load throw, and the Catch then leaves the rest unset.
-                rtfTech.RichTextBox.LoadFile(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
-                rtfTemp.RichTextBox.LoadFile(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
-                sk = File.ReadAllText(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
+                ' These two panes and sk show the record's saved mTech, mTemp and mRecordContent;
+                ' a NULL column gets data\demo.rtf under the current directory. Starting the
+                ' program from another folder then makes the load throw, and the Catch says so.
+                If oDr.Item("mTech") Is System.DBNull.Value Then
+                    rtfTech.RichTextBox.LoadFile(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
+                Else
+                    rtfTech.RichTextBox.Rtf = oDr.Item("mTech")
+                End If
+                If oDr.Item("mTemp") Is System.DBNull.Value Then
+                    rtfTemp.RichTextBox.LoadFile(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
+                Else
+                    rtfTemp.RichTextBox.Rtf = oDr.Item("mTemp")
+                End If
+                sk = If(oDr.Item("mRecordContent") Is System.DBNull.Value, _
+                        File.ReadAllText(Environment.CurrentDirectory.ToString & "\data\demo.rtf"), oDr.Item("mRecordContent"))
                 ' A NULL column becomes a single space, not "N", so the matching player stays
                 ' visible and gets " " as its URL.
                 skm = IIf(oDr.Item("mRecordAttach") Is System.DBNull.Value, " ", oDr.Item("mRecordAttach").ToString)
@@ -174,9 +183,10 @@ Partial Public Class frmMain
                 AxWindowsMediaPlayer2.Visible = IIf(UCase(txtMedia_B.Text) = "N", False, True)
 
             End While
-            oDr.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, g_myAppConsts.MsgCaption)
+        Finally
+            If Not oDr Is Nothing Then oDr.Close()
         End Try
     End Sub
 
@@ -580,10 +590,12 @@ Partial Public Class frmMain
             Dim tn As TreeNode
             ' tn stays Nothing when the tree has no root nodes.
             If g_oTv.GetNodeCount(False) > 0 Then
-                ' SelectedNode.Index is the node's position among its own siblings but is looked
-                ' up in the root collection. With no selection this throws, and the Catch asks the
-                ' user to select a root node.
-                tn = g_oTv.Nodes(g_oTv.SelectedNode.Index)
+                ' tn is the root node above the selected node. With no selection this throws, and
+                ' the Catch asks the user to select a root node.
+                tn = g_oTv.SelectedNode
+                While Not tn.Parent Is Nothing
+                    tn = tn.Parent
+                End While
             End If
             CTree.SaveNodeCollection(tn)
             g_bState_NodesDirty = False
@@ -652,9 +664,10 @@ Partial Public Class frmMain
             ' this point.
             sk = fKey.rtfKey.RichTextBox.Rtf.ToString
             skm = fKey.txtAvi.Text
-            fKey.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, g_myAppConsts.MsgCaption)
+        Finally
+            fKey.Dispose()
         End Try
     End Sub
 

@@ -24,6 +24,16 @@ Public Class LessonTests
         Assert.True(f.AxWindowsMediaPlayer1.Visible)
         Assert.Equal("video/if.avi", f.AxWindowsMediaPlayer1.URL)
         Assert.False(f.AxWindowsMediaPlayer2.Visible)
+
+        ' A lesson with no saved notes whose demo.rtf is missing says why it is not shown.
+        File.Move("data/demo.rtf", "data/demo.rtf.gone")
+        Try
+            Dim sMessage As Func(Of String) = AnswerMessage("OK")
+            f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
+            Assert.Contains("demo.rtf", sMessage())
+        Finally
+            File.Move("data/demo.rtf.gone", "data/demo.rtf")
+        End Try
         f.Dispose()
     End Sub
 
@@ -32,6 +42,7 @@ Public Class LessonTests
         Dim f As frmMain = StartMain()
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
         f.rtfTask.RichTextBox.Text = "学习任务：if (a) { 输出 }"
+        f.rtfTemp.RichTextBox.Text = "我的笔记"
         f.txtMedia_B.Text = "video/int.avi"
         Dim sMessage As Func(Of String) = AnswerDemo()
         Click(f, "btnSave")
@@ -41,6 +52,7 @@ Public Class LessonTests
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 3)
         f.oTv.SelectedNode = FindNode(f.oTv.Nodes, 2)
         Assert.Equal("学习任务：if (a) { 输出 }", f.rtfTask.RichTextBox.Text.Trim())
+        Assert.Equal("我的笔记", f.rtfTemp.RichTextBox.Text.Trim())
         Assert.True(f.AxWindowsMediaPlayer2.Visible)
         Assert.Equal("video/int.avi", f.AxWindowsMediaPlayer2.URL)
         f.Dispose()

@@ -118,12 +118,21 @@ Public Class OutlineTests
     End Sub
 
     <Fact>
-    Public Sub SavingWithNothingSelectedAsksForARootNode()
+    Public Sub SavingFromALessonWritesTheOutlineAndWithNothingSelectedAsksForARootNode()
         Dim f As frmMain = StartMain()
-        f.oTv.SelectedNode = Nothing
         Dim sMessage As Func(Of String) = AnswerMessage("OK")
+        ' The third lesson of the first course: its index is past the two root nodes.
+        Dim tn As TreeNode = FindNode(f.oTv.Nodes, 1).Nodes(2)
+        tn.Text = "已改名"
+        f.oTv.SelectedNode = tn
+        f.MenuSave.PerformClick()
+        Assert.Null(sMessage())
+
+        f.oTv.SelectedNode = Nothing
         f.MenuSave.PerformClick()
         Assert.Equal("请选择根节点，然后保存。", sMessage())
+        Click(f, "btnReload")
+        Assert.Equal("已改名", FindNode(f.oTv.Nodes, tn.Tag).Text)
         f.Dispose()
     End Sub
 
