@@ -121,7 +121,7 @@ Partial Public Class frmMain
         If g_bState_NodeAdd = False Then
             ShowRecord(oTv.SelectedNode.Tag)
         End If
-        ToolBar1.Items(3).Enabled = True
+        btnSave.Enabled = True
     End Sub
     Public Sub ShowRecord(ByVal iUID As String)
         Dim oDr As OleDb.OleDbDataReader = Nothing
@@ -264,11 +264,8 @@ Partial Public Class frmMain
                             ByVal bNodeSelected As Boolean, _
                             ByVal bNodesDirty As Boolean)
 
-        ' Toolbar items are addressed by position in the designer's AddRange list: 2 is
-        ' btnCollAll, 3 is btnSave and 6 is btnHelp. Reordering that list changes which
-        ' button these lines toggle.
-        ToolBar1.Items(6).Enabled = True
-        ToolBar1.Items(2).Enabled = True
+        btnHelp.Enabled = True
+        btnCollAll.Enabled = True
         If bNodesPresent Then
             MenuCo.Enabled = True
             MenuEx.Enabled = True
@@ -284,9 +281,9 @@ Partial Public Class frmMain
             End If
 
             If bNodesDirty Then
-                ToolBar1.Items(3).Enabled = True
+                btnSave.Enabled = True
             Else
-                ToolBar1.Items(3).Enabled = False
+                btnSave.Enabled = False
             End If
         Else
             ' With an empty tree only adding stays possible.
@@ -296,9 +293,9 @@ Partial Public Class frmMain
             MenuEx.Enabled = False
             MenuRename.Enabled = False
             If bNodesDirty Then
-                ToolBar1.Items(3).Enabled = True
+                btnSave.Enabled = True
             Else
-                ToolBar1.Items(3).Enabled = False
+                btnSave.Enabled = False
             End If
         End If
 
@@ -306,7 +303,7 @@ Partial Public Class frmMain
     Private Sub btnFile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim newFile As OpenFileDialog = New OpenFileDialog()
         If newFile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ToolBar1.Items(3).Enabled = True
+            btnSave.Enabled = True
         End If
 
     End Sub
