@@ -133,7 +133,6 @@ Partial Public Class frmMain
                 fDemo.ShowDialog()
                 Exit Sub
             End If
-            Dim tmp As String = ""
             ' Val makes the id numeric before it is put into the SQL, e.g. "12abc" gives 12 and ""
             ' or Nothing gives 0.
             oDr = CDataSvcs.GetReader("SELECT * FROM [CourseX] WHERE uid = " & CLng(Val(iUID)) & ";")
@@ -154,17 +153,17 @@ Partial Public Class frmMain
                 ' a NULL column gets data\demo.rtf under the current directory. Starting the
                 ' program from another folder then makes the load throw, and the Catch says so.
                 If oDr.Item("mTech") Is System.DBNull.Value Then
-                    rtfTech.RichTextBox.LoadFile(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
+                    rtfTech.RichTextBox.LoadFile(Environment.CurrentDirectory & "\data\demo.rtf")
                 Else
                     rtfTech.RichTextBox.Rtf = oDr.Item("mTech")
                 End If
                 If oDr.Item("mTemp") Is System.DBNull.Value Then
-                    rtfTemp.RichTextBox.LoadFile(Environment.CurrentDirectory.ToString & "\data\demo.rtf")
+                    rtfTemp.RichTextBox.LoadFile(Environment.CurrentDirectory & "\data\demo.rtf")
                 Else
                     rtfTemp.RichTextBox.Rtf = oDr.Item("mTemp")
                 End If
                 sk = If(oDr.Item("mRecordContent") Is System.DBNull.Value, _
-                        File.ReadAllText(Environment.CurrentDirectory.ToString & "\data\demo.rtf"), oDr.Item("mRecordContent"))
+                        File.ReadAllText(Environment.CurrentDirectory & "\data\demo.rtf"), oDr.Item("mRecordContent"))
                 ' A NULL column becomes a single space, not "N", so the matching player stays
                 ' visible and gets " " as its URL.
                 skm = IIf(oDr.Item("mRecordAttach") Is System.DBNull.Value, " ", oDr.Item("mRecordAttach").ToString)
@@ -429,15 +428,15 @@ Partial Public Class frmMain
         LoadTreeView()
         ' The window title is the database file name with ".mdb" removed, e.g. C:\x\course.mdb
         ' gives "course".
-        Me.Text = My.Computer.FileSystem.GetName(g_sDbLocation.ToString).Replace(".mdb", "")
+        Me.Text = My.Computer.FileSystem.GetName(g_sDbLocation).Replace(".mdb", "")
 
     End Sub
     Private Sub MenuSetPassword_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim frm As New frmPassword
         If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim sSql As String
-            sSql = "UPDATE [SharedUsers] SET UserPassword = '" & Replace(frm.txtPassword.Text.ToString, "'", "''") & "'"
-            sSql &= " WHERE UserName = '" & Replace(frm.txtUserName.Text.ToString, "'", "''") & "';"
+            sSql = "UPDATE [SharedUsers] SET UserPassword = '" & Replace(frm.txtPassword.Text, "'", "''") & "'"
+            sSql &= " WHERE UserName = '" & Replace(frm.txtUserName.Text, "'", "''") & "';"
             CDataSvcs.UpdatePassword(sSql)
             frm.Close()
             frm.Dispose()
@@ -565,14 +564,14 @@ Partial Public Class frmMain
         ' it''s.
         sSql = sSql & ",mRecordAttach = '" & Replace(skm, "'", "''") & "'"
         ' The key comes from Label1, the uid of the record last shown by ShowRecord.
-        sSql = sSql & " WHERE uid = " & Label1.Text.ToString & ";"
+        sSql = sSql & " WHERE uid = " & Label1.Text & ";"
         Try
             CDataSvcs.UpdateRecord( _
                    sSql, _
-                  rtfTask.RichTextBox.Rtf.ToString, _
-                   rtfTech.RichTextBox.Rtf.ToString, _
-                        rtfTemp.RichTextBox.Rtf.ToString, _
-                                             sk.ToString)
+                  rtfTask.RichTextBox.Rtf, _
+                   rtfTech.RichTextBox.Rtf, _
+                        rtfTemp.RichTextBox.Rtf, _
+                                             sk)
             System.Threading.Thread.Sleep(1)
             Dim fDemo As New frmDemo("保存完毕！")
             fDemo.ShowDialog()
@@ -612,8 +611,8 @@ Partial Public Class frmMain
         Dim frm As New frmPassword
         If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim sSql As String
-            sSql = "UPDATE [Users] SET UserPassword = '" & Replace(frm.txtPassword.Text.ToString, "'", "''") & "'"
-            sSql &= " WHERE UserName = '" & Replace(frm.txtUserName.Text.ToString, "'", "''") & "';"
+            sSql = "UPDATE [Users] SET UserPassword = '" & Replace(frm.txtPassword.Text, "'", "''") & "'"
+            sSql &= " WHERE UserName = '" & Replace(frm.txtUserName.Text, "'", "''") & "';"
             CDataSvcs.UpdatePassword(sSql)
             frm.Close()
             frm.Dispose()
@@ -659,7 +658,7 @@ Partial Public Class frmMain
             fKey.ShowDialog()
             ' The edited values are read back before Dispose, so the dialog must still exist at
             ' this point.
-            sk = fKey.rtfKey.RichTextBox.Rtf.ToString
+            sk = fKey.rtfKey.RichTextBox.Rtf
             skm = fKey.txtAvi.Text
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, g_myAppConsts.MsgCaption)
