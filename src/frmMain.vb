@@ -43,8 +43,8 @@ Partial Public Class frmMain
         Get
             Return sk
         End Get
-        Set(ByVal nIdValue As String)
-            sk = nIdValue
+        Set(ByVal Value As String)
+            sk = Value
         End Set
     End Property
 
@@ -123,7 +123,7 @@ Partial Public Class frmMain
         End If
         btnSave.Enabled = True
     End Sub
-    Public Sub ShowRecord(ByVal iUID As String)
+    Public Sub ShowRecord(ByVal sUID As String)
         Dim oDr As OleDb.OleDbDataReader = Nothing
         Try
             ' Showing a record is refused while a node add is pending; saving the outline clears
@@ -135,7 +135,7 @@ Partial Public Class frmMain
             End If
             ' Val makes the id numeric before it is put into the SQL, e.g. "12abc" gives 12 and ""
             ' or Nothing gives 0.
-            oDr = CDataSvcs.GetReader("SELECT * FROM [CourseX] WHERE uid = " & CLng(Val(iUID)) & ";")
+            oDr = CDataSvcs.GetReader("SELECT * FROM [CourseX] WHERE uid = " & CLng(Val(sUID)) & ";")
             ' If no row matches, this body never runs and the previous lesson's content stays on
             ' screen.
             While oDr.Read
@@ -206,20 +206,20 @@ Partial Public Class frmMain
 
                 ' The parent is captured before Remove, which detaches the node and clears its
                 ' Parent.
-                Dim s As TreeNode = m_tnSource.Parent
-                Dim newNode As TreeNode = CType(e.Data.GetData("System.Windows.Forms.TreeNode"), TreeNode)
+                Dim tnOldParent As TreeNode = m_tnSource.Parent
+                Dim tnDragged As TreeNode = CType(e.Data.GetData("System.Windows.Forms.TreeNode"), TreeNode)
                 ' The clone is added before the original is removed, so the whole subtree is
                 ' copied while it is still intact.
-                DestinationNode.Nodes.Add(CType(newNode.Clone(), TreeNode))
+                DestinationNode.Nodes.Add(CType(tnDragged.Clone(), TreeNode))
 
                 DestinationNode.ExpandAll()
 
-                newNode.Remove()
+                tnDragged.Remove()
 
                 ' A parent left with no children is switched to the leaf icons; a dragged root node
                 ' has no parent.
-                If Not s Is Nothing AndAlso s.GetNodeCount(True) = 0 Then
-                    With s
+                If Not tnOldParent Is Nothing AndAlso tnOldParent.GetNodeCount(True) = 0 Then
+                    With tnOldParent
                         .ImageIndex = g_myAppConsts.ImageIndexLeaf
                         .SelectedImageIndex = g_myAppConsts.SelectedImageIndexLeaf
                     End With
